@@ -1,0 +1,2 @@
+Partial Class AccessLegacyProcedureDataset4InstInfo
+End Class

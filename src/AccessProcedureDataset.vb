@@ -1,0 +1,449 @@
+Partial Public Class AccessProcedureDataset
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class TEST_INFORMATIONDataTable
+        Inherits Global.System.Data.TypedTableBase(Of TEST_INFORMATIONRow)
+        
+        ''' <summary>
+        ''' Builds every column in a fixed order, and that order sets each column's ordinal position
+        ''' in the table. Inserting or reordering columns here shifts the ordinals that code
+        ''' indexing columns by number relies on.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Private Sub InitClass()
+            ' TEST_NUMBER is the only non-string column. Every other column is typed as String, so
+            ' numeric-looking fields such as FREQUENCY or DELAY_BEFORE_MEASUREMENT hold text and
+            ' must be parsed by the reader.
+            Me.columnTEST_NUMBER = New Global.System.Data.DataColumn("TEST_NUMBER", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTEST_NUMBER)
+            Me.columnTEST_FUNCTION = New Global.System.Data.DataColumn("TEST_FUNCTION", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTEST_FUNCTION)
+            Me.columnTEST_TYPE = New Global.System.Data.DataColumn("TEST_TYPE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTEST_TYPE)
+            Me.columnTEST_TITLE = New Global.System.Data.DataColumn("TEST_TITLE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTEST_TITLE)
+            Me.columnTEST_VALUE = New Global.System.Data.DataColumn("TEST_VALUE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTEST_VALUE)
+            Me.columnINPUT_METHOD = New Global.System.Data.DataColumn("INPUT_METHOD", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnINPUT_METHOD)
+            Me.columnFREQUENCY = New Global.System.Data.DataColumn("FREQUENCY", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFREQUENCY)
+            Me.columnUNCERTAINTIES = New Global.System.Data.DataColumn("UNCERTAINTIES", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUNCERTAINTIES)
+            Me.columnWAVEFORM = New Global.System.Data.DataColumn("WAVEFORM", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnWAVEFORM)
+            Me.columnGRATICULE_HEIGHT = New Global.System.Data.DataColumn("GRATICULE_HEIGHT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGRATICULE_HEIGHT)
+            ' Names containing characters that are not valid in identifiers, such as "(", "%" and
+            ' "/", are stored in ExtendedProperties. This keeps the generated member name and the
+            ' real column name linked. Lookups by name must use the exact string, for example
+            ' "TOLERANCE(%)".
+            Me._columnTOLERANCE___ = New Global.System.Data.DataColumn("TOLERANCE(%)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnTOLERANCE___.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnTOLERANCE___")
+            Me._columnTOLERANCE___.ExtendedProperties.Add("Generator_UserColumnName", "TOLERANCE(%)")
+            MyBase.Columns.Add(Me._columnTOLERANCE___)
+            Me._columnTOLERANCE__VALUE_ = New Global.System.Data.DataColumn("TOLERANCE(+VALUE)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnTOLERANCE__VALUE_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnTOLERANCE__VALUE_")
+            Me._columnTOLERANCE__VALUE_.ExtendedProperties.Add("Generator_UserColumnName", "TOLERANCE(+VALUE)")
+            MyBase.Columns.Add(Me._columnTOLERANCE__VALUE_)
+            ' The "+" and "-" in the two tolerance column names both become underscores, so this
+            ' member needs an extra leading underscore to stay distinct from
+            ' _columnTOLERANCE__VALUE_. Renaming either member could make them collide.
+            Me.__columnTOLERANCE__VALUE_ = New Global.System.Data.DataColumn("TOLERANCE(-VALUE)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.__columnTOLERANCE__VALUE_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "__columnTOLERANCE__VALUE_")
+            Me.__columnTOLERANCE__VALUE_.ExtendedProperties.Add("Generator_UserColumnName", "TOLERANCE(-VALUE)")
+            MyBase.Columns.Add(Me.__columnTOLERANCE__VALUE_)
+            Me.columnINST_RANGE = New Global.System.Data.DataColumn("INST_RANGE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnINST_RANGE)
+            Me._column_READING = New Global.System.Data.DataColumn("%READING", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._column_READING.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_column_READING")
+            Me._column_READING.ExtendedProperties.Add("Generator_UserColumnName", "%READING")
+            MyBase.Columns.Add(Me._column_READING)
+            Me._column_FULL_SCALE = New Global.System.Data.DataColumn("%FULL_SCALE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._column_FULL_SCALE.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_column_FULL_SCALE")
+            Me._column_FULL_SCALE.ExtendedProperties.Add("Generator_UserColumnName", "%FULL_SCALE")
+            MyBase.Columns.Add(Me._column_FULL_SCALE)
+            Me.columnINST_ZERO = New Global.System.Data.DataColumn("INST_ZERO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnINST_ZERO)
+            Me._columnIEEE_TO_INST_1_ = New Global.System.Data.DataColumn("IEEE_TO_INST(1)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnIEEE_TO_INST_1_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnIEEE_TO_INST_1_")
+            Me._columnIEEE_TO_INST_1_.ExtendedProperties.Add("Generator_UserColumnName", "IEEE_TO_INST(1)")
+            MyBase.Columns.Add(Me._columnIEEE_TO_INST_1_)
+            Me._columnIEEE_TO_INST_2_ = New Global.System.Data.DataColumn("IEEE_TO_INST(2)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnIEEE_TO_INST_2_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnIEEE_TO_INST_2_")
+            Me._columnIEEE_TO_INST_2_.ExtendedProperties.Add("Generator_UserColumnName", "IEEE_TO_INST(2)")
+            MyBase.Columns.Add(Me._columnIEEE_TO_INST_2_)
+            Me._columnIEEE_TO_INST_3_ = New Global.System.Data.DataColumn("IEEE_TO_INST(3)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnIEEE_TO_INST_3_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnIEEE_TO_INST_3_")
+            Me._columnIEEE_TO_INST_3_.ExtendedProperties.Add("Generator_UserColumnName", "IEEE_TO_INST(3)")
+            MyBase.Columns.Add(Me._columnIEEE_TO_INST_3_)
+            Me._columnIEEE_TO_INST_4_ = New Global.System.Data.DataColumn("IEEE_TO_INST(4)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnIEEE_TO_INST_4_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnIEEE_TO_INST_4_")
+            Me._columnIEEE_TO_INST_4_.ExtendedProperties.Add("Generator_UserColumnName", "IEEE_TO_INST(4)")
+            MyBase.Columns.Add(Me._columnIEEE_TO_INST_4_)
+            Me._columnIEEE_TO_INST_5_ = New Global.System.Data.DataColumn("IEEE_TO_INST(5)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnIEEE_TO_INST_5_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnIEEE_TO_INST_5_")
+            Me._columnIEEE_TO_INST_5_.ExtendedProperties.Add("Generator_UserColumnName", "IEEE_TO_INST(5)")
+            MyBase.Columns.Add(Me._columnIEEE_TO_INST_5_)
+            Me._columnIEEE_TO_INST_6_ = New Global.System.Data.DataColumn("IEEE_TO_INST(6)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnIEEE_TO_INST_6_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnIEEE_TO_INST_6_")
+            Me._columnIEEE_TO_INST_6_.ExtendedProperties.Add("Generator_UserColumnName", "IEEE_TO_INST(6)")
+            MyBase.Columns.Add(Me._columnIEEE_TO_INST_6_)
+            Me._columnIEEE_TO_INST_7_ = New Global.System.Data.DataColumn("IEEE_TO_INST(7)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnIEEE_TO_INST_7_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnIEEE_TO_INST_7_")
+            Me._columnIEEE_TO_INST_7_.ExtendedProperties.Add("Generator_UserColumnName", "IEEE_TO_INST(7)")
+            MyBase.Columns.Add(Me._columnIEEE_TO_INST_7_)
+            Me._columnIEEE_TO_INST_8_ = New Global.System.Data.DataColumn("IEEE_TO_INST(8)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnIEEE_TO_INST_8_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnIEEE_TO_INST_8_")
+            Me._columnIEEE_TO_INST_8_.ExtendedProperties.Add("Generator_UserColumnName", "IEEE_TO_INST(8)")
+            MyBase.Columns.Add(Me._columnIEEE_TO_INST_8_)
+            Me._columnIEEE_TO_INST_9_ = New Global.System.Data.DataColumn("IEEE_TO_INST(9)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnIEEE_TO_INST_9_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnIEEE_TO_INST_9_")
+            Me._columnIEEE_TO_INST_9_.ExtendedProperties.Add("Generator_UserColumnName", "IEEE_TO_INST(9)")
+            MyBase.Columns.Add(Me._columnIEEE_TO_INST_9_)
+            Me._columnIEEE_TO_INST_10_ = New Global.System.Data.DataColumn("IEEE_TO_INST(10)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnIEEE_TO_INST_10_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnIEEE_TO_INST_10_")
+            Me._columnIEEE_TO_INST_10_.ExtendedProperties.Add("Generator_UserColumnName", "IEEE_TO_INST(10)")
+            MyBase.Columns.Add(Me._columnIEEE_TO_INST_10_)
+            Me._columnRS232_TO_INST_1_ = New Global.System.Data.DataColumn("RS232_TO_INST(1)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnRS232_TO_INST_1_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnRS232_TO_INST_1_")
+            Me._columnRS232_TO_INST_1_.ExtendedProperties.Add("Generator_UserColumnName", "RS232_TO_INST(1)")
+            MyBase.Columns.Add(Me._columnRS232_TO_INST_1_)
+            Me._columnRS232_TO_INST_2_ = New Global.System.Data.DataColumn("RS232_TO_INST(2)", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnRS232_TO_INST_2_.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnRS232_TO_INST_2_")
+            Me._columnRS232_TO_INST_2_.ExtendedProperties.Add("Generator_UserColumnName", "RS232_TO_INST(2)")
+            MyBase.Columns.Add(Me._columnRS232_TO_INST_2_)
+            Me.columnIEEE_CAL_COMMAND = New Global.System.Data.DataColumn("IEEE_CAL_COMMAND", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIEEE_CAL_COMMAND)
+            Me.columnPROMPT_BEFORE_TEST = New Global.System.Data.DataColumn("PROMPT_BEFORE_TEST", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPROMPT_BEFORE_TEST)
+            Me._columnBEFORE_TEST_SCAN_TEXT = New Global.System.Data.DataColumn("BEFORE_TEST_SCAN/TEXT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnBEFORE_TEST_SCAN_TEXT.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnBEFORE_TEST_SCAN_TEXT")
+            Me._columnBEFORE_TEST_SCAN_TEXT.ExtendedProperties.Add("Generator_UserColumnName", "BEFORE_TEST_SCAN/TEXT")
+            MyBase.Columns.Add(Me._columnBEFORE_TEST_SCAN_TEXT)
+            Me.columnBEFORE_TEST_PROMPT = New Global.System.Data.DataColumn("BEFORE_TEST_PROMPT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBEFORE_TEST_PROMPT)
+            Me._columnCALIBRATION_SCAN_TEXT = New Global.System.Data.DataColumn("CALIBRATION_SCAN/TEXT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me._columnCALIBRATION_SCAN_TEXT.ExtendedProperties.Add("Generator_ColumnVarNameInTable", "_columnCALIBRATION_SCAN_TEXT")
+            Me._columnCALIBRATION_SCAN_TEXT.ExtendedProperties.Add("Generator_UserColumnName", "CALIBRATION_SCAN/TEXT")
+            MyBase.Columns.Add(Me._columnCALIBRATION_SCAN_TEXT)
+            Me.columnCALIBRATION_PROMPT = New Global.System.Data.DataColumn("CALIBRATION_PROMPT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCALIBRATION_PROMPT)
+            Me.columnBLASTER_TEXT = New Global.System.Data.DataColumn("BLASTER_TEXT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBLASTER_TEXT)
+            Me.columnOUTPUT_TO_5051 = New Global.System.Data.DataColumn("OUTPUT_TO_5051", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOUTPUT_TO_5051)
+            Me.columnCAL_INSTRUMENT = New Global.System.Data.DataColumn("CAL_INSTRUMENT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCAL_INSTRUMENT)
+            Me.columnDELAY_BEFORE_MEASUREMENT = New Global.System.Data.DataColumn("DELAY_BEFORE_MEASUREMENT", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDELAY_BEFORE_MEASUREMENT)
+            Me.columnPROCEED_ON_PASS = New Global.System.Data.DataColumn("PROCEED_ON_PASS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPROCEED_ON_PASS)
+            Me.columnPRINT_RESULTS = New Global.System.Data.DataColumn("PRINT_RESULTS", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPRINT_RESULTS)
+            Me.columnNUMBER_OF_DECIMAL_PLACES = New Global.System.Data.DataColumn("NUMBER_OF_DECIMAL_PLACES", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNUMBER_OF_DECIMAL_PLACES)
+            Me.columnMETER_RANGE = New Global.System.Data.DataColumn("METER_RANGE", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMETER_RANGE)
+            Me.columnFORMULATION = New Global.System.Data.DataColumn("FORMULATION", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFORMULATION)
+            Me.columnRead_DP = New Global.System.Data.DataColumn("Read_DP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRead_DP)
+            Me.columnAutoUnits = New Global.System.Data.DataColumn("AutoUnits", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAutoUnits)
+            Me.columnAutoUncerts = New Global.System.Data.DataColumn("AutoUncerts", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAutoUncerts)
+            Me.columnNoise = New Global.System.Data.DataColumn("Noise", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNoise)
+            Me.columnMinNoSamp = New Global.System.Data.DataColumn("MinNoSamp", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMinNoSamp)
+            Me.columnExtConProg = New Global.System.Data.DataColumn("ExtConProg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtConProg)
+            Me.columnExtCalProg = New Global.System.Data.DataColumn("ExtCalProg", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtCalProg)
+            Me.columnExtCalPerSpec = New Global.System.Data.DataColumn("ExtCalPerSpec", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExtCalPerSpec)
+            ' The column name contains a space, "Readback Inst", while the member uses an
+            ' underscore. Lookups by name must use the spaced form.
+            Me.columnReadback_Inst = New Global.System.Data.DataColumn("Readback Inst", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnReadback_Inst)
+            Me.columnPre_Com = New Global.System.Data.DataColumn("Pre_Com", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPre_Com)
+            Me.columnPost_Com = New Global.System.Data.DataColumn("Post_Com", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPost_Com)
+            Me.columnLabProcUncert = New Global.System.Data.DataColumn("LabProcUncert", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLabProcUncert)
+            Me.columnTraceUncertLine = New Global.System.Data.DataColumn("TraceUncertLine", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTraceUncertLine)
+            ' MaxLength applies to the string columns only. A value longer than its limit is
+            ' rejected when written to the row, instead of being truncated. For example, a
+            ' three-character TEST_FUNCTION fails against its limit of 2.
+            Me.columnTEST_FUNCTION.MaxLength = 2
+            Me.columnTEST_TYPE.MaxLength = 1
+            Me.columnTEST_TITLE.MaxLength = 100
+            Me.columnTEST_VALUE.MaxLength = 14
+            Me.columnINPUT_METHOD.MaxLength = 1
+            Me.columnFREQUENCY.MaxLength = 10
+            Me.columnUNCERTAINTIES.MaxLength = 10
+            Me.columnWAVEFORM.MaxLength = 1
+            Me.columnGRATICULE_HEIGHT.MaxLength = 2
+            Me._columnTOLERANCE___.MaxLength = 6
+            Me._columnTOLERANCE__VALUE_.MaxLength = 10
+            Me.__columnTOLERANCE__VALUE_.MaxLength = 10
+            Me.columnINST_RANGE.MaxLength = 15
+            Me._column_READING.MaxLength = 15
+            Me._column_FULL_SCALE.MaxLength = 15
+            Me.columnINST_ZERO.MaxLength = 15
+            Me._columnIEEE_TO_INST_1_.MaxLength = 30
+            Me._columnIEEE_TO_INST_2_.MaxLength = 30
+            Me._columnIEEE_TO_INST_3_.MaxLength = 30
+            Me._columnIEEE_TO_INST_4_.MaxLength = 30
+            Me._columnIEEE_TO_INST_5_.MaxLength = 30
+            Me._columnIEEE_TO_INST_6_.MaxLength = 30
+            Me._columnIEEE_TO_INST_7_.MaxLength = 30
+            Me._columnIEEE_TO_INST_8_.MaxLength = 30
+            Me._columnIEEE_TO_INST_9_.MaxLength = 30
+            Me._columnIEEE_TO_INST_10_.MaxLength = 30
+            Me._columnRS232_TO_INST_1_.MaxLength = 30
+            Me._columnRS232_TO_INST_2_.MaxLength = 30
+            Me.columnIEEE_CAL_COMMAND.MaxLength = 30
+            Me.columnPROMPT_BEFORE_TEST.MaxLength = 1
+            Me._columnBEFORE_TEST_SCAN_TEXT.MaxLength = 255
+            Me.columnBEFORE_TEST_PROMPT.MaxLength = 255
+            Me._columnCALIBRATION_SCAN_TEXT.MaxLength = 255
+            Me.columnCALIBRATION_PROMPT.MaxLength = 255
+            Me.columnBLASTER_TEXT.MaxLength = 80
+            Me.columnOUTPUT_TO_5051.MaxLength = 15
+            Me.columnCAL_INSTRUMENT.MaxLength = 2
+            Me.columnDELAY_BEFORE_MEASUREMENT.MaxLength = 3
+            Me.columnPROCEED_ON_PASS.MaxLength = 2
+            Me.columnPRINT_RESULTS.MaxLength = 1
+            Me.columnNUMBER_OF_DECIMAL_PLACES.MaxLength = 2
+            Me.columnMETER_RANGE.MaxLength = 10
+            Me.columnFORMULATION.MaxLength = 255
+            Me.columnRead_DP.MaxLength = 2
+            Me.columnAutoUnits.MaxLength = 1
+            Me.columnAutoUncerts.MaxLength = 1
+            Me.columnNoise.MaxLength = 10
+            Me.columnMinNoSamp.MaxLength = 5
+            Me.columnExtConProg.MaxLength = 80
+            Me.columnExtCalProg.MaxLength = 80
+            Me.columnExtCalPerSpec.MaxLength = 10
+            Me.columnReadback_Inst.MaxLength = 5
+            ' Pre_Com and Post_Com allow far longer text than any other column, while every other
+            ' text column is capped at 255 characters or fewer.
+            Me.columnPre_Com.MaxLength = 536870910
+            Me.columnPost_Com.MaxLength = 536870910
+            Me.columnLabProcUncert.MaxLength = 80
+            Me.columnTraceUncertLine.MaxLength = 80
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Function NewTEST_INFORMATIONRow() As TEST_INFORMATIONRow
+            ' The new row is detached and has the table's columns. It belongs to the table only
+            ' after it is added to Rows.
+            Return CType(Me.NewRow,TEST_INFORMATIONRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            ' Every row this table creates comes from here. This is what lets the typed events and
+            ' accessors cast rows without checking.
+            Return New TEST_INFORMATIONRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            ' Reports the typed row class to the DataTable base, which uses it when building row
+            ' arrays.
+            Return GetType(TEST_INFORMATIONRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            ' The base method runs first, so the untyped DataTable RowChanged event fires before
+            ' the typed event. The same order holds in the three handlers below.
+            MyBase.OnRowChanged(e)
+            ' The typed event is raised only when a handler is attached. The cast of e.Row holds
+            ' because NewRowFromBuilder only ever creates TEST_INFORMATIONRow instances.
+            If (Not (Me.TEST_INFORMATIONRowChangedEvent) Is Nothing) Then
+                RaiseEvent TEST_INFORMATIONRowChanged(Me, New TEST_INFORMATIONRowChangeEvent(CType(e.Row,TEST_INFORMATIONRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.TEST_INFORMATIONRowChangingEvent) Is Nothing) Then
+                RaiseEvent TEST_INFORMATIONRowChanging(Me, New TEST_INFORMATIONRowChangeEvent(CType(e.Row,TEST_INFORMATIONRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.TEST_INFORMATIONRowDeletedEvent) Is Nothing) Then
+                RaiseEvent TEST_INFORMATIONRowDeleted(Me, New TEST_INFORMATIONRowChangeEvent(CType(e.Row,TEST_INFORMATIONRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.TEST_INFORMATIONRowDeletingEvent) Is Nothing) Then
+                RaiseEvent TEST_INFORMATIONRowDeleting(Me, New TEST_INFORMATIONRowChangeEvent(CType(e.Row,TEST_INFORMATIONRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Sub RemoveTEST_INFORMATIONRow(ByVal row As TEST_INFORMATIONRow)
+            ' Rows.Remove deletes the row and accepts the change immediately. The row is not left
+            ' in the Deleted state, so a later adapter update sees nothing to delete for it.
+            Me.Rows.Remove(row)
+        End Sub
+        
+        ''' <summary>
+        ''' Builds the XML schema type that describes this table when it is serialized. The type
+        ''' contains an inline XSD section followed by a diffgram section, and it adds the dataset
+        ''' schema to xs unless an identical one is already there.
+        ''' </summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence
+            Dim ds As AccessProcedureDataset = New AccessProcedureDataset
+            ' The first wildcard accepts any number of elements, from zero upward, in the XML
+            ' Schema namespace. This is where the inline schema of the table goes.
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            ' The second wildcard requires at least one element in the diffgram namespace, which
+            ' carries the row data and change state.
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            ' The fixed attributes record the dataset namespace and the table type name. Readers
+            ' use these to match serialized data back to TEST_INFORMATIONDataTable.
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "TEST_INFORMATIONDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            ' If the set already holds a schema for this target namespace whose serialized form
+            ' matches this dataset's schema, return without adding it again. A schema in the same
+            ' namespace with different content does not match, and falls through to the Add below.
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        ' Reset s2 for every candidate so bytes from a previous schema never
+                        ' remain in the comparison.
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        ' Equal length is only a quick filter. Schemas of different lengths cannot
+                        ' match, so the byte loop runs only on candidates of the same size.
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            ' Compare byte by byte and stop at the first mismatch. Reaching the
+                            ' end of s1 means the two serialized schemas are identical. Both
+                            ' streams have equal length, so s2 cannot run out first.
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            ' Returning here skips the Add, but the Finally block still closes
+                            ' both streams.
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    ' Both streams are closed on every path, including the early return and any
+                    ' exception thrown while writing a schema.
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            ' Reached when no matching schema is present: either the namespace is absent, or every
+            ' schema under it differs.
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents strongly named DataRow class.
+    '''</summary>
+    Partial Public Class INSTRUMENT_INFORMATIONRow
+        Inherits Global.System.Data.DataRow
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            ' The cast succeeds because the row is created through the builder of an
+            ' INSTRUMENT_INFORMATIONDataTable.
+            Me.tableINSTRUMENT_INFORMATION = CType(Me.Table,INSTRUMENT_INFORMATIONDataTable)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
+        Public Property INSTRUMENT_DESCRIPTION() As String
+            Get
+                ' The getter assumes the cell holds a string. A null cell goes to the Catch below
+                ' instead of returning Nothing.
+                Try 
+                    Return CType(Me(Me.tableINSTRUMENT_INFORMATION.INSTRUMENT_DESCRIPTIONColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    ' Reading a null cell casts DBNull to String, which raises
+                    ' InvalidCastException. It is rethrown here as StrongTypingException with the
+                    ' original as the inner exception, so callers get a typed error instead of a
+                    ' null string.
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'INSTRUMENT_DESCRIPTION' in table 'INSTRUMENT_INFORMATION' is DBN"& _ 
+                            "ull.", e)
+                End Try
+            End Get
+            Set
+                ' The setter performs no cast, so the column's own type and MaxLength rules decide
+                ' whether the value is accepted.
+                Me(Me.tableINSTRUMENT_INFORMATION.INSTRUMENT_DESCRIPTIONColumn) = value
+            End Set
+        End Property
+        
+    End Class
+    
+End Class
