@@ -1,5 +1,5 @@
 Module Globals
-    Public Class a
+    Public Class app
         Public Shared ProcedurePath As String = "" 'the full path to the procedure currently being processed
         Public Shared username As String = ""
         Public Shared userID As Integer = 0

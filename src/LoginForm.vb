@@ -33,7 +33,7 @@ Public Class LoginForm
 
             Dim builder As New SqlConnectionStringBuilder
 
-            Dim CN As New SqlConnection(My.Settings("SQLConnection"))
+            Dim CN As New SqlConnection(My.Settings("SqlConnection"))
             ' The password is hashed with SHA2_512 on the server, and uspLogin returns its verdict
             ' in @responseMessage, selected as a single column.
             Dim CMD As New SqlCommand("DECLARE @responseMessage nvarchar(250), @hash varbinary(64) set @hash = HASHBYTES('SHA2_512',@password)EXEC dbo.uspLogin @pLoginName = @loginName,@pPassword = @hash,@responseMessage = @responseMessage OUTPUT SELECT  @responseMessage as N'@responseMessage'") With {
