@@ -44,6 +44,7 @@ Public Class Ui
     ' Opens the program's main form, whose Load shows the login dialog until someone is let in.
     Public Function OpenMainForm() As MainForm
         Globals.app.loggedin = False
+        Globals.app.qrefloadfailed = False
         Dim form As New MainForm()
         form.Show()
         Return form
