@@ -806,14 +806,6 @@ Partial Public Class SQLDataset
             Me.InitVars
         End Sub
         
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public ReadOnly Property ProcedurePathColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnProcedurePath
-            End Get
-        End Property
-        
     End Class
     
     '''<summary>
