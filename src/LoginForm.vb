@@ -45,18 +45,21 @@ Public Class LoginForm
             CMD.Parameters.Add("@password", SqlDbType.VarChar, 8000).Value = txtpassword.Text
             CMD.Parameters.Add("@loginName", SqlDbType.NVarChar, 4000).Value = cboUserName.SelectedItem.ToString
 
-            Dim Data_Reader As SqlDataReader
+            Dim Data_Reader As SqlDataReader = Nothing
 
-            CN.Open()
-            CMD.CommandTimeout = 500
-            Data_Reader = CMD.ExecuteReader()
+            Try
+                CN.Open()
+                CMD.CommandTimeout = 500
+                Data_Reader = CMD.ExecuteReader()
 
-            Do While Data_Reader.Read() = True
-                ' Only the first column of the last row read is kept.
-                result = Data_Reader.GetString(0)
-            Loop
-            Data_Reader.Close()
-            CN.Close()
+                Do While Data_Reader.Read() = True
+                    ' Only the first column of the last row read is kept.
+                    result = Data_Reader.GetString(0)
+                Loop
+            Finally
+                If Data_Reader IsNot Nothing Then Data_Reader.Close()
+                CN.Close()
+            End Try
             ' Compare the Password that was selected. 
             If result = True Then
                 Globals.app.username = cboUserName.SelectedItem.ToString
