@@ -121,6 +121,7 @@ Public Class MainForm
             MsgBox("Failed to load data from legacy QREF database. Please contact Cyvonia for assistance")
             Dim loadqrefNowTime = Now()
             WriteLog(loadqrefNowTime.ToString("yyyy-MM-dd HH-mm-ss") & " : === QREF Load Failed ===", logname)
+            Me.Cursor = Cursors.Default
             Exit Sub
         End If
 
@@ -472,7 +473,9 @@ Public Class MainForm
                                             sqlProc_TestInfoTableAdapter.InsertTestLine(procRow("PROCEDURE"), If(IsDBNull(testRow.Item("TEST_NUMBER")), Nothing, testRow.Item("TEST_NUMBER")), If(IsDBNull(testRow.Item("TEST_FUNCTION")), Nothing, testRow.Item("TEST_FUNCTION")), If(IsDBNull(testRow.Item("TEST_TYPE")), Nothing, testRow.Item("TEST_TYPE")), If(IsDBNull(testRow.Item("TEST_TITLE")), Nothing, testRow.Item("TEST_TITLE")), If(IsDBNull(testRow.Item("TEST_VALUE")), Nothing, testRow.Item("TEST_VALUE")), If(IsDBNull(testRow.Item("INPUT_METHOD")), Nothing, testRow.Item("INPUT_METHOD")), If(IsDBNull(testRow.Item("FREQUENCY")), Nothing, testRow.Item("FREQUENCY")), If(IsDBNull(testRow.Item("UNCERTAINTIES")), Nothing, testRow.Item("UNCERTAINTIES")), If(IsDBNull(testRow.Item("WAVEFORM")), Nothing, testRow.Item("WAVEFORM")), If(IsDBNull(testRow.Item("GRATICULE_HEIGHT")), Nothing, testRow.Item("GRATICULE_HEIGHT")), If(IsDBNull(testRow.Item("TOLERANCE(%)")), Nothing, testRow.Item("TOLERANCE(%)")), If(IsDBNull(testRow.Item("TOLERANCE(+VALUE)")), Nothing, testRow.Item("TOLERANCE(+VALUE)")), If(IsDBNull(testRow.Item("TOLERANCE(-VALUE)")), Nothing, testRow.Item("TOLERANCE(-VALUE)")), If(IsDBNull(testRow.Item("INST_RANGE")), Nothing, testRow.Item("INST_RANGE")), If(IsDBNull(testRow.Item("%READING")), Nothing, testRow.Item("%READING")), If(IsDBNull(testRow.Item("%FULL_SCALE")), Nothing, testRow.Item("%FULL_SCALE")), If(IsDBNull(testRow.Item("INST_ZERO")), Nothing, testRow.Item("INST_ZERO")), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, If(IsDBNull(testRow.Item("RS232_TO_INST(1)")), Nothing, testRow.Item("RS232_TO_INST(1)")), If(IsDBNull(testRow.Item("RS232_TO_INST(2)")), Nothing, testRow.Item("RS232_TO_INST(2)")), If(IsDBNull(testRow.Item("IEEE_CAL_COMMAND")), Nothing, testRow.Item("IEEE_CAL_COMMAND")), If(IsDBNull(testRow.Item("PROMPT_BEFORE_TEST")), Nothing, testRow.Item("PROMPT_BEFORE_TEST")), If(IsDBNull(testRow.Item("BEFORE_TEST_SCAN/TEXT")), Nothing, testRow.Item("BEFORE_TEST_SCAN/TEXT")), If(IsDBNull(testRow.Item("BEFORE_TEST_PROMPT")), Nothing, testRow.Item("BEFORE_TEST_PROMPT")), If(IsDBNull(testRow.Item("CALIBRATION_SCAN/TEXT")), Nothing, testRow.Item("CALIBRATION_SCAN/TEXT")), If(IsDBNull(testRow.Item("CALIBRATION_PROMPT")), Nothing, testRow.Item("CALIBRATION_PROMPT")), If(IsDBNull(testRow.Item("BLASTER_TEXT")), Nothing, testRow.Item("BLASTER_TEXT")), If(IsDBNull(testRow.Item("OUTPUT_TO_5051")), Nothing, testRow.Item("OUTPUT_TO_5051")), If(IsDBNull(testRow.Item("CAL_INSTRUMENT")), Nothing, testRow.Item("CAL_INSTRUMENT")), If(IsDBNull(testRow.Item("DELAY_BEFORE_MEASUREMENT")), Nothing, testRow.Item("DELAY_BEFORE_MEASUREMENT")), If(IsDBNull(testRow.Item("PROCEED_ON_PASS")), Nothing, testRow.Item("PROCEED_ON_PASS")), If(IsDBNull(testRow.Item("PRINT_RESULTS")), Nothing, testRow.Item("PRINT_RESULTS")), If(IsDBNull(testRow.Item("NUMBER_OF_DECIMAL_PLACES")), Nothing, testRow.Item("NUMBER_OF_DECIMAL_PLACES")), If(IsDBNull(testRow.Item("METER_RANGE")), Nothing, testRow.Item("METER_RANGE")), If(IsDBNull(testRow.Item("FORMULATION")), Nothing, testRow.Item("FORMULATION")), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, If(uuts = "", Nothing, uuts), Nothing, Nothing, Nothing)
                                         Next
                                     Catch e9 As Exception
-
+                                        Dim testLegacy3NowTime = Now()
+                                        WriteLog(testLegacy3NowTime.ToString("yyyy-MM-dd HH-mm-ss") + " : an error occurred while inserting test from procedure " + procRow("PROCEDURE").ToString, logname)
+                                        WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") + " : " + procRow("PROCEDURE").ToString + " " + e9.ToString, logname)
                                     End Try
 
                                 Catch e11 As Exception
@@ -533,6 +536,7 @@ Public Class MainForm
         If File.Exists("C:\ProCal\Programs\SQLServerAddress.dat") = False Then
             MsgBox("could Not find Server Settings, application closing")
             Application.Exit()
+            Exit Sub
         End If
 
         'Create the SQLConnection String
@@ -589,6 +593,7 @@ Public Class MainForm
         Catch ex As Exception
             MsgBox("An error occurred while loading settings and initialising the application. Please contact Cyvonia for further assistance")
             Application.Exit()
+            Exit Sub
         End Try
 
         Try
