@@ -1,5 +1,6 @@
 Imports System.IO
 Imports System.Text.RegularExpressions
+Imports System.Windows.Forms
 Imports Procedure_Converter
 Imports Xunit
 
@@ -7,14 +8,15 @@ Imports Xunit
 Public Class ConversionTests
     Private Shared ReadOnly Fixtures As String = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data")
 
-    ' Logs in, presses the button once and hands back every message box shown.
-    Private Shared Function Convert() As List(Of String)
+    ' Logs in, presses the button once and hands back every message box shown; then hands the form to afterwards.
+    Private Shared Function Convert(Optional afterwards As Action(Of MainForm) = Nothing) As List(Of String)
         Dim messages As List(Of String) = Nothing
         Ui.Run(Sub(ui)
                    ui.LoginSteps.Enqueue(Ui.LogIn("admin", "admin123"))
                    Dim main = ui.OpenMainForm()
                    main.btnImportProcedures.PerformClick()
                    messages = ui.Messages
+                   If afterwards IsNot Nothing Then afterwards(main)
                End Sub)
         Return messages
     End Function
@@ -88,7 +90,9 @@ Public Class ConversionTests
         Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))).FullName
         File.WriteAllText(Path.Combine(folder, "Qref.mdb"), "not an Access database")
         Using lab As New Lab(folder)
-            Dim messages = Convert()
+            Dim cursor As Cursor = Nothing
+            Dim messages = Convert(Sub(main) cursor = main.Cursor)
+            Assert.Equal(Cursors.Default, cursor)
             Assert.Equal("Failed to load data from legacy QREF database. Please contact Cyvonia for assistance", messages.Last())
             Assert.Contains("Unrecognized database format", messages.First())
             Assert.Equal(0, lab.Query("SELECT [PROCEDURE] FROM dbo.Proc_QRef").Rows.Count)

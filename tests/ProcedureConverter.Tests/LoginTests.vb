@@ -1,3 +1,4 @@
+Imports System.Diagnostics
 Imports Procedure_Converter
 Imports Xunit
 
@@ -62,6 +63,23 @@ Public Class LoginTests
                        Assert.Equal({"Incorrect Username / Password, please try again", "Only Administrators can run this function"}, ui.Messages)
                    End Sub)
             Assert.Equal(3, lab.Query("SELECT LoginHistoryNum FROM dbo.Logins_History").Rows.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MissingServerSettingsCloseTheProgramWithoutLogin()
+        Using lab As New Lab("/procedures")
+            Dim loginShown = False
+            Process.Start(New ProcessStartInfo("rm", "C:/ProCal/Programs/SQLServerAddress.dat ""C:\ProCal\Programs\SQLServerAddress.dat""") With {.UseShellExecute = False}).WaitForExit()
+            Ui.Run(Sub(ui)
+                       ui.LoginSteps.Enqueue(Sub(login)
+                                                 loginShown = True
+                                                 login.Close()
+                                             End Sub)
+                       ui.OpenMainForm()
+                       Assert.Equal({"could Not find Server Settings, application closing"}, ui.Messages)
+                   End Sub)
+            Assert.False(loginShown)
         End Using
     End Sub
 End Class
