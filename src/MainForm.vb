@@ -43,8 +43,7 @@ Public Class MainForm
         If checkTables() = False Then
             'If an error occurs, advise the user and exit
             Me.Cursor = Cursors.Default
-            Dim checksqlNowTime = Now()
-            WriteLog(checksqlNowTime.ToString("yyyy-MM-dd HH-mm-ss") & " : === SQL Tables Could Not Be Created ===", logname)
+            WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") & " : === SQL Tables Could Not Be Created ===", logname)
             MsgBox("An error occurred while creating/checking Procedure Tables against Database. Please contact Cyvonia for assistance")
             Exit Sub
         End If
@@ -119,8 +118,7 @@ Public Class MainForm
         'if the thread failed then advise the user
         If qrefloadfailed Then
             MsgBox("Failed to load data from legacy QREF database. Please contact Cyvonia for assistance")
-            Dim loadqrefNowTime = Now()
-            WriteLog(loadqrefNowTime.ToString("yyyy-MM-dd HH-mm-ss") & " : === QREF Load Failed ===", logname)
+            WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") & " : === QREF Load Failed ===", logname)
             Me.Cursor = Cursors.Default
             Exit Sub
         End If
@@ -148,8 +146,7 @@ Public Class MainForm
                 ' the check below uses whatever Proc_QRef currently holds.
                 Proc_QRefTableAdapter.FillByProcedureNumber(SQLDataset.Proc_QRef, procRow("PROCEDURE"))
             Catch ex2 As Exception
-                Dim qrefNowTime = Now()
-                WriteLog(qrefNowTime.ToString("yyyy-MM-dd HH-mm-ss") + " : === Failed to search for procedure number " + procRow("PROCEDURE") + " ===", logname)
+                WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") + " : === Failed to search for procedure number " + procRow("PROCEDURE") + " ===", logname)
             End Try
 
             ' Only numbers not already in Proc_QRef are imported. Otherwise the else branch logs a
@@ -206,8 +203,7 @@ Public Class MainForm
                             Me.legacyINSTRUMENT_INFORMATIONTableAdapterMissingFields.Fill(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION)
                             Me.sqlProc_InstInfoTableAdapter.InsertProcedureInfo(procRow("PROCEDURE"), Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(0), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(1)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(1)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(2)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(2)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(3)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(3)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(4)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(4)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(5)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(5)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(6)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(6)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(7)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(7)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(8)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(8)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(9)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(9)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(10)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(10)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(11)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(11)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(12)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(12)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(13)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(13)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(14)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(14)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(15)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(15)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(16)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(16)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(17)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(17)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(18)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(18)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(19)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(19)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(20)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(20)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(21)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(21)), If(IsDBNull(Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(22)), Nothing, Me.AccessLegacyProcedureDataset4InstInfo.INSTRUMENT_INFORMATION.Rows(0).Item(22)), Nothing, Nothing, Nothing)
                         Catch e4 As Exception
-                            Dim instinfoNowTime = Now()
-                            WriteLog(instinfoNowTime.ToString("yyyy-MM-dd HH-mm-ss") + " : === Failed to insert data from " + procRow("PROCEDURE") + " Into ProcInstrumentInformation ===", logname)
+                            WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") + " : === Failed to insert data from " + procRow("PROCEDURE") + " Into ProcInstrumentInformation ===", logname)
                         End Try
 
                     End Try
@@ -288,8 +284,7 @@ Public Class MainForm
                                     lblStatus.Text = "Inserting test number " + testRow.Item("TEST_NUMBER").ToString
                                     Me.Refresh()
                                 Catch err13 As Exception
-                                    Dim testinfoNowTime = Now()
-                                    WriteLog(testinfoNowTime.ToString("yyyy-MM-dd HH-mm-ss") + " : an error occurred while inserting test from procedure " + procRow("PROCEDURE"), logname)
+                                    WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") + " : an error occurred while inserting test from procedure " + procRow("PROCEDURE"), logname)
                                     WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") & " : " + err13.ToString, logname)
                                 End Try
                             Next
@@ -297,8 +292,7 @@ Public Class MainForm
                             ' A message box appears for each procedure whose test insert fails,
                             ' and the import pauses until it is closed.
                             MsgBox("An error occurred inserting tests")
-                            Dim testNowTime = Now()
-                            WriteLog(testNowTime.ToString("yyyy-MM-dd HH-mm-ss") + " : an error occurred while inserting test from procedure " + procRow("PROCEDURE"), logname)
+                            WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") + " : an error occurred while inserting test from procedure " + procRow("PROCEDURE"), logname)
                             WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") & " : " + procRow("PROCEDURE").ToString + " " + e5.ToString, logname)
                         End Try
 
@@ -358,8 +352,7 @@ Public Class MainForm
 
                                 Next
                             Catch err8 As Exception
-                                Dim testLegacyNowTime = Now()
-                                WriteLog(testLegacyNowTime.ToString("yyyy-MM-dd HH-mm-ss") + " : an error occurred while inserting test from procedure " + procRow("PROCEDURE"), logname)
+                                WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") + " : an error occurred while inserting test from procedure " + procRow("PROCEDURE"), logname)
                                 WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") + " : " + procRow("PROCEDURE") + " " + err8.ToString, logname)
 
                             End Try
@@ -415,8 +408,7 @@ Public Class MainForm
                                         sqlProc_TestInfoTableAdapter.InsertTestLine(procRow("PROCEDURE"), If(IsDBNull(testRow.Item("TEST_NUMBER")), Nothing, testRow.Item("TEST_NUMBER")), If(IsDBNull(testRow.Item("TEST_FUNCTION")), Nothing, testRow.Item("TEST_FUNCTION")), If(IsDBNull(testRow.Item("TEST_TYPE")), Nothing, testRow.Item("TEST_TYPE")), If(IsDBNull(testRow.Item("TEST_TITLE")), Nothing, testRow.Item("TEST_TITLE")), If(IsDBNull(testRow.Item("TEST_VALUE")), Nothing, testRow.Item("TEST_VALUE")), If(IsDBNull(testRow.Item("INPUT_METHOD")), Nothing, testRow.Item("INPUT_METHOD")), If(IsDBNull(testRow.Item("FREQUENCY")), Nothing, testRow.Item("FREQUENCY")), If(IsDBNull(testRow.Item("UNCERTAINTIES")), Nothing, testRow.Item("UNCERTAINTIES")), If(IsDBNull(testRow.Item("WAVEFORM")), Nothing, testRow.Item("WAVEFORM")), If(IsDBNull(testRow.Item("GRATICULE_HEIGHT")), Nothing, testRow.Item("GRATICULE_HEIGHT")), If(IsDBNull(testRow.Item("TOLERANCE(%)")), Nothing, testRow.Item("TOLERANCE(%)")), If(IsDBNull(testRow.Item("TOLERANCE(+VALUE)")), Nothing, testRow.Item("TOLERANCE(+VALUE)")), If(IsDBNull(testRow.Item("TOLERANCE(-VALUE)")), Nothing, testRow.Item("TOLERANCE(-VALUE)")), If(IsDBNull(testRow.Item("INST_RANGE")), Nothing, testRow.Item("INST_RANGE")), If(IsDBNull(testRow.Item("%READING")), Nothing, testRow.Item("%READING")), If(IsDBNull(testRow.Item("%FULL_SCALE")), Nothing, testRow.Item("%FULL_SCALE")), If(IsDBNull(testRow.Item("INST_ZERO")), Nothing, testRow.Item("INST_ZERO")), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, If(IsDBNull(testRow.Item("RS232_TO_INST(1)")), Nothing, testRow.Item("RS232_TO_INST(1)")), If(IsDBNull(testRow.Item("RS232_TO_INST(2)")), Nothing, testRow.Item("RS232_TO_INST(2)")), If(IsDBNull(testRow.Item("IEEE_CAL_COMMAND")), Nothing, testRow.Item("IEEE_CAL_COMMAND")), If(IsDBNull(testRow.Item("PROMPT_BEFORE_TEST")), Nothing, testRow.Item("PROMPT_BEFORE_TEST")), If(IsDBNull(testRow.Item("BEFORE_TEST_SCAN/TEXT")), Nothing, testRow.Item("BEFORE_TEST_SCAN/TEXT")), If(IsDBNull(testRow.Item("BEFORE_TEST_PROMPT")), Nothing, testRow.Item("BEFORE_TEST_PROMPT")), If(IsDBNull(testRow.Item("CALIBRATION_SCAN/TEXT")), Nothing, testRow.Item("CALIBRATION_SCAN/TEXT")), If(IsDBNull(testRow.Item("CALIBRATION_PROMPT")), Nothing, testRow.Item("CALIBRATION_PROMPT")), If(IsDBNull(testRow.Item("BLASTER_TEXT")), Nothing, testRow.Item("BLASTER_TEXT")), If(IsDBNull(testRow.Item("OUTPUT_TO_5051")), Nothing, testRow.Item("OUTPUT_TO_5051")), If(IsDBNull(testRow.Item("CAL_INSTRUMENT")), Nothing, testRow.Item("CAL_INSTRUMENT")), If(IsDBNull(testRow.Item("DELAY_BEFORE_MEASUREMENT")), Nothing, testRow.Item("DELAY_BEFORE_MEASUREMENT")), If(IsDBNull(testRow.Item("PROCEED_ON_PASS")), Nothing, testRow.Item("PROCEED_ON_PASS")), If(IsDBNull(testRow.Item("PRINT_RESULTS")), Nothing, testRow.Item("PRINT_RESULTS")), If(IsDBNull(testRow.Item("NUMBER_OF_DECIMAL_PLACES")), Nothing, testRow.Item("NUMBER_OF_DECIMAL_PLACES")), If(IsDBNull(testRow.Item("METER_RANGE")), Nothing, testRow.Item("METER_RANGE")), If(IsDBNull(testRow.Item("FORMULATION")), Nothing, testRow.Item("FORMULATION")), If(IsDBNull(testRow.Item("Read_DP")), Nothing, testRow.Item("Read_DP")), If(IsDBNull(testRow.Item("AutoUnits")), Nothing, testRow.Item("AutoUnits")), If(IsDBNull(testRow.Item("AutoUncerts")), Nothing, testRow.Item("AutoUncerts")), If(IsDBNull(testRow.Item("Noise")), Nothing, testRow.Item("Noise")), If(IsDBNull(testRow.Item("MinNoSamp")), Nothing, testRow.Item("MinNoSamp")), If(IsDBNull(testRow.Item("ExtConProg")), Nothing, testRow.Item("ExtConProg")), If(IsDBNull(testRow.Item("ExtCalProg")), Nothing, testRow.Item("ExtCalProg")), If(IsDBNull(testRow.Item("ExtCalPerSpec")), Nothing, testRow.Item("ExtCalPerSpec")), Nothing, If(uuts = "", Nothing, uuts), Nothing, Nothing, Nothing)
                                     Next
                                 Catch errs9 As Exception
-                                    Dim testLegacy2NowTime = Now()
-                                    WriteLog(testLegacy2NowTime.ToString("yyyy-MM-dd HH-mm-ss") + " : an error occurred while inserting test from procedure " + procRow("PROCEDURE"), logname)
+                                    WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") + " : an error occurred while inserting test from procedure " + procRow("PROCEDURE"), logname)
                                     WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") + " : " + procRow("PROCEDURE") + " " + errs9.ToString, logname)
                                 End Try
 
@@ -473,16 +465,14 @@ Public Class MainForm
                                             sqlProc_TestInfoTableAdapter.InsertTestLine(procRow("PROCEDURE"), If(IsDBNull(testRow.Item("TEST_NUMBER")), Nothing, testRow.Item("TEST_NUMBER")), If(IsDBNull(testRow.Item("TEST_FUNCTION")), Nothing, testRow.Item("TEST_FUNCTION")), If(IsDBNull(testRow.Item("TEST_TYPE")), Nothing, testRow.Item("TEST_TYPE")), If(IsDBNull(testRow.Item("TEST_TITLE")), Nothing, testRow.Item("TEST_TITLE")), If(IsDBNull(testRow.Item("TEST_VALUE")), Nothing, testRow.Item("TEST_VALUE")), If(IsDBNull(testRow.Item("INPUT_METHOD")), Nothing, testRow.Item("INPUT_METHOD")), If(IsDBNull(testRow.Item("FREQUENCY")), Nothing, testRow.Item("FREQUENCY")), If(IsDBNull(testRow.Item("UNCERTAINTIES")), Nothing, testRow.Item("UNCERTAINTIES")), If(IsDBNull(testRow.Item("WAVEFORM")), Nothing, testRow.Item("WAVEFORM")), If(IsDBNull(testRow.Item("GRATICULE_HEIGHT")), Nothing, testRow.Item("GRATICULE_HEIGHT")), If(IsDBNull(testRow.Item("TOLERANCE(%)")), Nothing, testRow.Item("TOLERANCE(%)")), If(IsDBNull(testRow.Item("TOLERANCE(+VALUE)")), Nothing, testRow.Item("TOLERANCE(+VALUE)")), If(IsDBNull(testRow.Item("TOLERANCE(-VALUE)")), Nothing, testRow.Item("TOLERANCE(-VALUE)")), If(IsDBNull(testRow.Item("INST_RANGE")), Nothing, testRow.Item("INST_RANGE")), If(IsDBNull(testRow.Item("%READING")), Nothing, testRow.Item("%READING")), If(IsDBNull(testRow.Item("%FULL_SCALE")), Nothing, testRow.Item("%FULL_SCALE")), If(IsDBNull(testRow.Item("INST_ZERO")), Nothing, testRow.Item("INST_ZERO")), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, If(IsDBNull(testRow.Item("RS232_TO_INST(1)")), Nothing, testRow.Item("RS232_TO_INST(1)")), If(IsDBNull(testRow.Item("RS232_TO_INST(2)")), Nothing, testRow.Item("RS232_TO_INST(2)")), If(IsDBNull(testRow.Item("IEEE_CAL_COMMAND")), Nothing, testRow.Item("IEEE_CAL_COMMAND")), If(IsDBNull(testRow.Item("PROMPT_BEFORE_TEST")), Nothing, testRow.Item("PROMPT_BEFORE_TEST")), If(IsDBNull(testRow.Item("BEFORE_TEST_SCAN/TEXT")), Nothing, testRow.Item("BEFORE_TEST_SCAN/TEXT")), If(IsDBNull(testRow.Item("BEFORE_TEST_PROMPT")), Nothing, testRow.Item("BEFORE_TEST_PROMPT")), If(IsDBNull(testRow.Item("CALIBRATION_SCAN/TEXT")), Nothing, testRow.Item("CALIBRATION_SCAN/TEXT")), If(IsDBNull(testRow.Item("CALIBRATION_PROMPT")), Nothing, testRow.Item("CALIBRATION_PROMPT")), If(IsDBNull(testRow.Item("BLASTER_TEXT")), Nothing, testRow.Item("BLASTER_TEXT")), If(IsDBNull(testRow.Item("OUTPUT_TO_5051")), Nothing, testRow.Item("OUTPUT_TO_5051")), If(IsDBNull(testRow.Item("CAL_INSTRUMENT")), Nothing, testRow.Item("CAL_INSTRUMENT")), If(IsDBNull(testRow.Item("DELAY_BEFORE_MEASUREMENT")), Nothing, testRow.Item("DELAY_BEFORE_MEASUREMENT")), If(IsDBNull(testRow.Item("PROCEED_ON_PASS")), Nothing, testRow.Item("PROCEED_ON_PASS")), If(IsDBNull(testRow.Item("PRINT_RESULTS")), Nothing, testRow.Item("PRINT_RESULTS")), If(IsDBNull(testRow.Item("NUMBER_OF_DECIMAL_PLACES")), Nothing, testRow.Item("NUMBER_OF_DECIMAL_PLACES")), If(IsDBNull(testRow.Item("METER_RANGE")), Nothing, testRow.Item("METER_RANGE")), If(IsDBNull(testRow.Item("FORMULATION")), Nothing, testRow.Item("FORMULATION")), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, If(uuts = "", Nothing, uuts), Nothing, Nothing, Nothing)
                                         Next
                                     Catch e9 As Exception
-                                        Dim testLegacy3NowTime = Now()
-                                        WriteLog(testLegacy3NowTime.ToString("yyyy-MM-dd HH-mm-ss") + " : an error occurred while inserting test from procedure " + procRow("PROCEDURE").ToString, logname)
+                                        WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") + " : an error occurred while inserting test from procedure " + procRow("PROCEDURE").ToString, logname)
                                         WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") + " : " + procRow("PROCEDURE").ToString + " " + e9.ToString, logname)
                                     End Try
 
                                 Catch e11 As Exception
-                                    Dim testConverterNowTimeErr = Now()
                                     ' Reached only when all four TEST_INFORMATION layouts fail to
                                     ' fill.
-                                    WriteLog(testConverterNowTimeErr.ToString("yyyy-MM-dd HH-mm-ss") + " : an error occurred while converting procedure " + procRow("PROCEDURE") + " to SQL Format" + vbCrLf + "The procedure is not in a recognised format", logname)
+                                    WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") + " : an error occurred while converting procedure " + procRow("PROCEDURE") + " to SQL Format" + vbCrLf + "The procedure is not in a recognised format", logname)
                                     ' The detail written is the exception from the first layout
                                     ' attempt, not from this last one.
                                     WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") + " : " + procRow("PROCEDURE") + " " + e8.ToString, logname)
@@ -508,8 +498,7 @@ Public Class MainForm
                         ' check at the start then refuses any further run against this database.
                         Me.Proc_QRefTableAdapter.InsertNewProc(procRow("PROCEDURE"), If(IsDBNull(procRow("DESCRIPTION")), Nothing, procRow("DESCRIPTION")), If(IsDBNull(procRow("MANUFACTURER")), Nothing, procRow("MANUFACTURER")), If(IsDBNull(procRow("MODEL")), Nothing, procRow("MODEL")), If(IsDBNull(procRow("VERSION")), Nothing, procRow("VERSION")), If(IsDBNull(procRow("IDNUMBER")), Nothing, procRow("IDNUMBER")), If(IsDBNull(procRow("Stock Code")), Nothing, procRow("Stock Code")), Acceptable, Now)
                     Catch in1 As Exception
-                        Dim inserterrNowTime = Now()
-                        WriteLog(inserterrNowTime.ToString("yyyy-MM-dd HH-mm-ss") + " : " + procRow("PROCEDURE") + " could not be inserted into QREF becuase " + in1.ToString, logname)
+                        WriteLog(Now.ToString("yyyy-MM-dd HH-mm-ss") + " : " + procRow("PROCEDURE") + " could not be inserted into QREF becuase " + in1.ToString, logname)
                     End Try
                     Windows.Forms.Application.DoEvents()
                 Else
