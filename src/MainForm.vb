@@ -22,7 +22,7 @@ Public Class MainForm
     End Sub
 
 
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnImportProcedures.Click
+    Private Sub btnImportProcedures_Click(sender As Object, e As EventArgs) Handles btnImportProcedures.Click
         Dim logpath = "C:/ProCal/Programs/ProcedureLog_"
 
         Dim NowTime = Now()
@@ -520,7 +520,7 @@ Public Class MainForm
 
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         'Check the server address file is accessible for this computer
         If File.Exists("C:\ProCal\Programs\SQLServerAddress.dat") = False Then
             MsgBox("could Not find Server Settings, application closing")
@@ -590,8 +590,8 @@ Public Class MainForm
             ' logging in reopens it. Any exception while showing it ends the process with exit
             ' code 1.
             While loggedin = False
-                Dim iLOT As New LoginForm
-                iLOT.ShowDialog()
+                Dim loginDialog As New LoginForm
+                loginDialog.ShowDialog()
             End While
 
         Catch ex As Exception
@@ -634,7 +634,7 @@ Public Class MainForm
             Dim cmdString As String = "SELECT OBJECT_ID('Proc_InstInfo')"
 
             ' One connection serves all checks and creates. It is built from the connection string
-            ' written in Form1_Load.
+            ' written in MainForm_Load.
             Using con As New System.Data.SqlClient.SqlConnection(My.Settings("SqlConnection"))
                 con.Open()
 
