@@ -31,8 +31,6 @@ Public Class LoginForm
             ' Open the Connection and Select the Password from the User Table.
             Dim result As Boolean = False
 
-            Dim builder As New SqlConnectionStringBuilder
-
             Dim CN As New SqlConnection(My.Settings("SqlConnection"))
             ' The password is hashed with SHA2_512 on the server, and uspLogin returns its verdict
             ' in @responseMessage, selected as a single column.
